@@ -698,7 +698,7 @@ end1:
     ''' time.
     ''' </summary>
     Public Sub Updatebox1()
-        While update = True
+        While Runing.update = True
             Thread.Sleep(2000)
             lootsnum.Invoke(Sub()
                                 lootsnum.Text = loots.ToString()
