@@ -52,6 +52,30 @@ Public Class TrackingTests
     End Sub
 
     <Fact>
+    Public Sub Heals_ChargeTheHealToolAboveItsLifestealMaximumAndTheOverTimeToolAlways()
+        Dim f = Open()
+        For Each tool In {("h1", 0.2D, 0.03D, 10D), ("h2", 1D, 0.1D, 50D)}
+            f.Button1.PerformClick()
+            With Forms.Addheal
+                .nam.Text = tool.Item1
+                .weaammo.Value = tool.Item2
+                .weapde.Value = tool.Item3
+                .lifesteal.Value = tool.Item4
+                .Button1.PerformClick()
+            End With
+        Next
+        Assert.Equal({"h1, 0.2, 0.03, 10", "h2, 1, 0.1, 50"}, f.healtool.Items.Cast(Of String)())
+        Assert.Equal({"h1, 0.2, 0.03, 10", "h2, 1, 0.1, 50"}, File.ReadAllLines(Path.Combine(ListDir, "heallist.txt")))
+        f.healtool.SelectedIndex = 0
+        f.Button3.PerformClick()
+        Pick(f.healttool, "t1, 0.1, 0.01", f.Button4)
+        StartTracking()
+        Chat("[System] [] You healed yourself 12.0 points", "[System] [] You healed yourself 10.0 points",
+             "[System] [] Received Effect Over Time: Heal")
+        Shows({"0.3000", "0.04000", "0.34"}, Function() {f.hammocost.Text, f.hdecaycost.Text, f.costtotal.Text})
+    End Sub
+
+    <Fact>
     Public Sub PauseAndRestart_CountLinesWrittenWhilePausedAfterTheRestart()
         Dim f = Open()
         StartTracking()
