@@ -221,7 +221,7 @@ Public Class From
                                 Killtwoc.killcostrun += realshotscostsone
                             End If
                         End If
-                        runammo += Setupone.ammo_wea + Setupone.Ammo_amp
+                        runammo += realammoSetupone
                         rundecay += realdecaysets
                         evaded += 1
                         shotscount += 1
@@ -236,7 +236,7 @@ Public Class From
                                 Killtwoc.killstart = DateTime.UtcNow
                             End If
                         End If
-                        runammo += Setupone.ammo_wea + Setupone.Ammo_amp
+                        runammo += realammoSetupone
                         rundecay += realdecaysets
                         crit += 1
                         shotscount += 1
@@ -272,7 +272,7 @@ Public Class From
                             End If
                         End If
 
-                        runammo += Setupone.ammo_wea + Setupone.Ammo_amp
+                        runammo += realammoSetupone
                         rundecay += realdecaysets
                         shotscount += 1
                         Dim shot As Short = line12.Split(" ").Length()
@@ -291,7 +291,7 @@ Public Class From
                             Killtwoc.killcostrun += realshotscostsone
                         End If
                     ElseIf line12.Contains("[System] [] You missed") Then
-                        runammo += Setupone.ammo_wea + Setupone.Ammo_amp
+                        runammo += realammoSetupone
                         rundecay += realdecaysets
                         miss += 1
                         shotscount += 1

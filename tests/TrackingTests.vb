@@ -52,6 +52,18 @@ Public Class TrackingTests
     End Sub
 
     <Fact>
+    Public Sub Tracking_ChargesEachShotWithTheCheckedSetupsAmmo()
+        Dim f = Open()
+        Pick(f.gunlist1, "a, 1, 0.1", f.selgun1)
+        Pick(f.gunlist2, "b, 2, 0.5", f.selgun2)
+        f.setup2.Checked = True
+        StartTracking()
+        Chat("[System] [] You inflicted 10.0 points of damage", "[System] [] Critical hit - Additional damage! You inflicted 20.0 points of damage",
+             "[System] [] You missed", "[System] [] The target Evaded your attack", "[System] [] You inflicted 10.0 points of damage")
+        Shows({"5", "10.00", "2.50", "12.50"}, Function() {f.shots.Text, f.ammocost.Text, f.decay.Text, f.costtotal.Text})
+    End Sub
+
+    <Fact>
     Public Sub Heals_ChargeTheHealToolAboveItsLifestealMaximumAndTheOverTimeToolAlways()
         Dim f = Open()
         For Each tool In {("h1", 0.2D, 0.03D, 10D), ("h2", 1D, 0.1D, 50D)}
