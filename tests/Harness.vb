@@ -69,6 +69,14 @@ Public MustInherit Class Harness
         Assert.Equal(expected, actual())
     End Sub
 
+    Protected Shared Function Items(box As ComboBox) As String()
+        Return box.Items.Cast(Of String)().ToArray()
+    End Function
+
+    Protected Shared Function Lines(list As String) As String()
+        Return File.ReadAllLines(Path.Combine(ListDir, list))
+    End Function
+
     Protected Sub Pick(box As ComboBox, item As String, selectButton As Button)
         box.Items.Add(item)
         box.SelectedItem = item

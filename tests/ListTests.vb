@@ -5,14 +5,6 @@
 Public Class ListTests
     Inherits Harness
 
-    Private Shared Function Items(box As ComboBox) As String()
-        Return box.Items.Cast(Of String)().ToArray()
-    End Function
-
-    Private Shared Function Lines(list As String) As String()
-        Return File.ReadAllLines(Path.Combine(ListDir, list))
-    End Function
-
     <Fact>
     Public Sub Start_LoadsListFilesAndCreatesMissingOnesEmpty()
         File.WriteAllText(Path.Combine(ListDir, "gunlist.txt"), "g1, 2, 0.5" & vbCrLf & "g2, 1, 0.1")

@@ -1,5 +1,3 @@
-Imports System.Threading
-
 ''' <summary>
 ''' Following the chat log: the counters, the kill rows and the boxes, pause, the clear buttons and
 ''' closing.
@@ -76,8 +74,8 @@ Public Class TrackingTests
                 .Button1.PerformClick()
             End With
         Next
-        Assert.Equal({"h1, 0.2, 0.03, 10", "h2, 1, 0.1, 50"}, f.healtool.Items.Cast(Of String)())
-        Assert.Equal({"h1, 0.2, 0.03, 10", "h2, 1, 0.1, 50"}, File.ReadAllLines(Path.Combine(ListDir, "heallist.txt")))
+        Assert.Equal({"h1, 0.2, 0.03, 10", "h2, 1, 0.1, 50"}, Items(f.healtool))
+        Assert.Equal({"h1, 0.2, 0.03, 10", "h2, 1, 0.1, 50"}, Lines("heallist.txt"))
         f.healtool.SelectedIndex = 0
         f.Button3.PerformClick()
         Pick(f.healttool, "t1, 0.1, 0.01", f.Button4)
