@@ -38,6 +38,7 @@ Public Class From
                 inread.ReadLine()
                 index += 1
             End While
+            inread.Close()
 
             File_index = index
             ' Both threads loop forever and stop only when aborted in From2.
@@ -70,6 +71,7 @@ Public Class From
         ' Everything before this byte offset, the log length when the thread starts, is ignored.
         ' The count made in the start handler is overwritten on the next line.
         Dim i As Long = stream.Length
+        stream.Close()
         File_index = linemar
         killone = selkill1.Checked
         killtwo = selkill2.Checked
@@ -352,6 +354,7 @@ Public Class From
             End While
 
 end1:
+            inread.Close()
             ' countloops is not reset when more loot arrives, so a burst is cut off after two
             ' delayed passes and the summary is written anyway.
             If countloops > 1 Then

@@ -32,6 +32,10 @@ Public Class TrackingTests
         Shows({"5", "1", "1", "1", "40.0", "1", "10.00", "2.50", "12.50", "30.0000", "5.0000", "20.0000", "55.00", "42.50", "Green", "2", "1", "1"}, AddressOf Boxes)
         Assert.Equal("04,  40.0,  3.5,    10.0,  35.00" & vbLf, f.RichTextBox1.Text)
         Assert.Equal(("", "10.0", ""), (f.k1hits.Text, f.k1cost.Text, f.k2cost.Text))
+        ' Each pass of the reader closes the log again, so no handles pile up.
+        Dim openHandles = Directory.GetFileSystemEntries("/proc/self/fd").Length
+        WaitUntil(Function() False, 1)
+        Assert.InRange(Directory.GetFileSystemEntries("/proc/self/fd").Length, 0, openHandles + 1)
     End Sub
 
     <Fact>
