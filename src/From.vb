@@ -377,8 +377,7 @@ end1:
                     End If
                     ' A kill is closed on the first flush after its loot arrived. The row holds
                     ' hits, damage, loot/cost ratio, cost and loot. For example, loot 3.00 and
-                    ' cost 2.50 give 1.2. killcostrun must be nonzero, because Decimal division by
-                    ' zero throws.
+                    ' cost 2.50 give 1.2. A kill that cost nothing shows a ratio of 0.
                     If Killonec.looting = True And fc = False Then
                         Killonec.killing = False
                         Killonec.looting = False
@@ -387,7 +386,7 @@ end1:
                                                 ' PadLeft pads with zeros to a minimum width, for
                                                 ' example 7 hits become "07" and damage 42 becomes
                                                 ' "0042". Longer values are not cut.
-                                                RichTextBox1.AppendText(Killonec.hit_kill.ToString.PadLeft(2, "0"c) & ",  " & Killonec.damage.ToString.PadLeft(4, "0"c) & ",  " & Math.Round(Killonec.loot / Killonec.killcostrun, 2).ToString.PadLeft(2, "0"c) & ",    " & Math.Round(Killonec.killcostrun, 2).ToString.PadLeft(2, "0"c) & ",  " & Math.Round(Killonec.loot, 2).ToString.PadLeft(2, "0"c) & vbLf)
+                                                RichTextBox1.AppendText(Killonec.hit_kill.ToString.PadLeft(2, "0"c) & ",  " & Killonec.damage.ToString.PadLeft(4, "0"c) & ",  " & Math.Round(If(Killonec.killcostrun = 0, 0, Killonec.loot / Killonec.killcostrun), 2).ToString.PadLeft(2, "0"c) & ",    " & Math.Round(Killonec.killcostrun, 2).ToString.PadLeft(2, "0"c) & ",  " & Math.Round(Killonec.loot, 2).ToString.PadLeft(2, "0"c) & vbLf)
                                             End Sub)
                         k1hits.Invoke(Sub()
                                           k1hits.Text = ""
@@ -426,7 +425,7 @@ end1:
                                                 RichTextBox1.AppendText(Killtwoc.damage.ToString.PadLeft(5, "0"c) & ",  ")
                                             End Sub)
                         RichTextBox1.Invoke(Sub()
-                                                RichTextBox1.AppendText(Math.Round(Killtwoc.loot / Killtwoc.killcostrun, 2).ToString.PadLeft(2, "0"c) & ",    ")
+                                                RichTextBox1.AppendText(Math.Round(If(Killtwoc.killcostrun = 0, 0, Killtwoc.loot / Killtwoc.killcostrun), 2).ToString.PadLeft(2, "0"c) & ",    ")
                                             End Sub)
                         RichTextBox1.Invoke(Sub()
                                                 RichTextBox1.AppendText(Math.Round(Killtwoc.killcostrun, 2).ToString.PadLeft(2, "0"c) & ",  ")
@@ -801,7 +800,9 @@ end1:
                                  End Sub)
                 damageavg.Invoke(Sub()
                                      ' Damage per unit of weapon cost. Healing costs are left out.
-                                     damageavg.Value = Math.Round(totaldamage / (runammo + rundecay), 2)
+                                     ' With no weapon cost, after clear roi or with nothing
+                                     ' selected, the box keeps its last value.
+                                     damageavg.Value = If(runammo + rundecay = 0, damageavg.Value, Math.Round(totaldamage / (runammo + rundecay), 2))
                                  End Sub)
                 shotsavg.Invoke(Sub()
                                     ' Fraction of shots that were plain hits. For example, 100

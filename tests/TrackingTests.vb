@@ -39,6 +39,20 @@ Public Class TrackingTests
     End Sub
 
     <Fact>
+    Public Sub Tracking_WritesKillsThatCostNothingWithARatioOfZeroAndKeepsUpdating()
+        Dim f = Open()
+        StartTracking()
+        Dim kill = {"[System] [] You inflicted 10.0 points of damage", "[System] [] You received Shrapnel x (3000) Value: 30.00 PED"}
+        Chat(kill)
+        WaitUntil(Function() Runing.loots = 1)
+        f.selkill2.Checked = True
+        Chat(kill)
+        WaitUntil(Function() Runing.loots = 2)
+        Assert.Equal("01,  10.0,  00,    00,  30.00" & vbLf & "01,  010.0,  00,    00,  30.00,  " & vbLf, f.RichTextBox1.Text)
+        Shows({"2", "60.00"}, Function() {f.shots.Text, f.pl.Text})
+    End Sub
+
+    <Fact>
     Public Sub Tracking_WritesTheKillTwoRowAndShowsALossInRed()
         Dim f = Open()
         Pick(f.gunlist1, "g, 2, 0.5", f.selgun1)
