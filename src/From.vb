@@ -549,11 +549,11 @@ end1:
     ''' <summary>
     ''' Gun list items are "name,ammo,decay". Eco lowers both by ench percent: ench 5 turns ammo 2.0
     ''' into 1.9. Damage raises both by ench tenths: ench 5 turns 2.0 into 3.0. With ench 0 or
-    ''' neither option checked, the values are unchanged. An item must be selected, or Split runs on
-    ''' Nothing.
+    ''' neither option checked, the values are unchanged. With no item selected, select does nothing.
     ''' </summary>
     Private Sub Selgun1_Click(sender As Object, e As EventArgs) Handles selgun1.Click
         Dim te001 As String = gunlist1.SelectedItem
+        If te001 Is Nothing Then Exit Sub
         Dim Parts() As String = te001.Split(",")
         Dim ammoCostValue As Decimal = Parts(1)
         Dim Gundecay As Decimal = Parts(2)
@@ -572,6 +572,7 @@ end1:
     End Sub
     Private Sub Selgun2_Click(sender As Object, e As EventArgs) Handles selgun2.Click
         Dim te001 As String = gunlist2.SelectedItem
+        If te001 Is Nothing Then Exit Sub
         Dim Parts() As String = te001.Split(",")
         Dim ammoCostValue As Decimal = Parts(1)
         Dim Gundecay As Decimal = Parts(2)
@@ -593,12 +594,14 @@ end1:
     ''' </summary>
     Private Sub Selatt1_Click(sender As Object, e As EventArgs) Handles selatt1.Click
         Dim te002 As String = attlist1.SelectedItem
+        If te002 Is Nothing Then Exit Sub
         Dim Parts() As String = te002.Split(",")
         Dim Attdecay As Decimal = Parts(1)
         Setupone.Att_decay = Attdecay
     End Sub
     Private Sub Selatt2_Click(sender As Object, e As EventArgs) Handles selatt2.Click
         Dim te002 As String = attlist2.SelectedItem
+        If te002 Is Nothing Then Exit Sub
         Dim Parts() As String = te002.Split(",")
         Dim Attdecay As Decimal = Parts(1)
         Setuptwo.Att_decay = Attdecay
@@ -609,6 +612,7 @@ end1:
     ''' </summary>
     Private Sub Selamp1_Click(sender As Object, e As EventArgs) Handles selamp1.Click
         Dim te003 As String = amplist1.SelectedItem
+        If te003 Is Nothing Then Exit Sub
         Dim Parts() As String = te003.Split(",")
         Dim Ammoamp As Decimal = Parts(1)
         Dim Ampdecay As Decimal = Parts(2)
@@ -617,6 +621,7 @@ end1:
     End Sub
     Private Sub Selamp2_Click(sender As Object, e As EventArgs) Handles selamp2.Click
         Dim te003 As String = amplist2.SelectedItem
+        If te003 Is Nothing Then Exit Sub
         Dim Parts() As String = te003.Split(",")
         Dim Ammoamp As Decimal = Parts(1)
         Dim Ampdecay As Decimal = Parts(2)
@@ -838,6 +843,7 @@ end1:
     ''' </summary>
     Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
         Dim te006 As String = healtool.SelectedItem
+        If te006 Is Nothing Then Exit Sub
         Dim Parts() As String = te006.Split(",")
         Dim hammocost As Decimal = Parts(1)
         Dim hdecay As Decimal = Parts(2)
@@ -873,6 +879,7 @@ end1:
     ''' </summary>
     Private Sub Button4_Click_1(sender As Object, e As EventArgs) Handles Button4.Click
         Dim te006 As String = healttool.SelectedItem
+        If te006 Is Nothing Then Exit Sub
         Dim Parts() As String = te006.Split(",")
         Dim hammocost As Decimal = Parts(1)
         Dim hdecay As Decimal = Parts(2)

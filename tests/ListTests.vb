@@ -127,6 +127,9 @@ Public Class ListTests
     <Fact>
     Public Sub SelectAttAmpAndHealOverTime_SetTheirSetupValues()
         Dim f = Open()
+        For Each nothingChosen In {f.selgun1, f.selgun2, f.selatt1, f.selatt2, f.selamp1, f.selamp2, f.Button3, f.Button4}
+            nothingChosen.PerformClick()
+        Next
         Pick(f.attlist1, "a1, 0.05", f.selatt1)
         Pick(f.attlist2, "a2, 0.5", f.selatt2)
         Pick(f.amplist1, "p1, 0.5, 0.1", f.selamp1)
