@@ -58,19 +58,19 @@ Public Class From
     Private Sub Filereader()
         Dim linemar As Integer = 0
         Dim loot As Short = 0
-        Dim text12 As String
-        Dim fc As Boolean = False
+        Dim word As String
+        Dim lootwait As Boolean = False
         Dim stream As FileStream
         Dim inread As StreamReader
-        Dim line12 As String
+        Dim logline As String
         Dim countloops As Short = 0
         stream = New FileStream(Filepath, FileMode.Open, FileAccess.Read, FileShare.ReadWrite)
-        Dim realdecaysets As Decimal
-        Dim realammoSetupone As Decimal
-        Dim realshotscostsone As Decimal
+        Dim realdecay As Decimal
+        Dim realammo As Decimal
+        Dim realshotcost As Decimal
         ' Everything before this byte offset, the log length when the thread starts, is ignored.
         ' The count made in the start handler is overwritten on the next line.
-        Dim i As Long = stream.Length
+        Dim logstart As Long = stream.Length
         stream.Close()
         File_index = linemar
         killone = selkill1.Checked
@@ -80,23 +80,15 @@ Public Class From
         ' gives 1.85 per shot.
         While True
             If setup1.Checked = True Then
-                realdecaysets = Setupone.Amp_decay + Setupone.Weap_decay + Setupone.Att_decay
-                realammoSetupone = Setupone.ammo_wea + Setupone.Ammo_amp
-                realshotscostsone = realdecaysets + realammoSetupone
-                Dim hitemdecaay As Decimal = Setupone.Hitem_decay
-                Dim hammocost As Decimal = Setupone.Hammo_burn
-                realdecaysets = Setupone.Amp_decay + Setupone.Weap_decay + Setupone.Att_decay
-                realshotscostsone = realdecaysets + Setupone.ammo_wea + Setupone.Ammo_amp
+                realdecay = Setupone.Amp_decay + Setupone.Weap_decay + Setupone.Att_decay
+                realammo = Setupone.ammo_wea + Setupone.Ammo_amp
+                realshotcost = realdecay + realammo
             End If
 
             If setup2.Checked = True Then
-                realdecaysets = Setuptwo.Amp_decay + Setuptwo.Weap_decay + Setuptwo.Att_decay
-                realammoSetupone = Setuptwo.ammo_wea + Setuptwo.Ammo_amp
-                realshotscostsone = realdecaysets + realammoSetupone
-                Dim hitemdecaay As Decimal = Setuptwo.Hitem_decay
-                Dim hammocost As Decimal = Setuptwo.Hammo_burn
-                realdecaysets = Setuptwo.Amp_decay + Setuptwo.Weap_decay + Setuptwo.Att_decay
-                realshotscostsone = realdecaysets + Setuptwo.ammo_wea + Setuptwo.Ammo_amp
+                realdecay = Setuptwo.Amp_decay + Setuptwo.Weap_decay + Setuptwo.Att_decay
+                realammo = Setuptwo.ammo_wea + Setuptwo.Ammo_amp
+                realshotcost = realdecay + realammo
             End If
 
             ' Paused threads poll every 3 seconds, so resuming can take up to that long.
@@ -108,21 +100,21 @@ Public Class From
             End If
             linemar = 0
 
-            ' fc stays set while a loot burst may still be arriving. Each pass it stays set adds
-            ' an extra 100 ms wait and bumps countloops. The kill summary at end1 is held back
+            ' lootwait stays set while a loot burst may still be arriving. Each pass it stays set
+            ' adds an extra 100 ms wait and bumps countloops. The kill summary at end1 is held back
             ' until two such passes have gone by, so every item line of one loot adds to the same
             ' kill.
-            If fc = True Then
+            If lootwait = True Then
                 countloops += 1
                 Thread.Sleep(100)
             End If
             ' FileShare.ReadWrite lets the game keep writing the log while it is open here.
             stream = New FileStream(Filepath, FileMode.Open, FileAccess.Read, FileShare.ReadWrite)
-            stream.Seek(i, SeekOrigin.Begin)
+            stream.Seek(logstart, SeekOrigin.Begin)
             inread = New StreamReader(stream)
-            ' File_index counts lines read after byte offset i. Each pass reopens the log, seeks
-            ' to i and skips that many lines, so every pass rereads all lines of the session
-            ' before reaching new ones.
+            ' File_index counts lines read after byte offset logstart. Each pass reopens the log,
+            ' seeks to logstart and skips that many lines, so every pass rereads all lines of the
+            ' session before reaching new ones.
             While linemar <> File_index
                 inread.ReadLine()
                 linemar += 1
@@ -134,26 +126,26 @@ Public Class From
                 GoTo end1
             End If
             While Not inread.EndOfStream
-                line12 = inread.ReadLine()
+                logline = inread.ReadLine()
                 File_index += 1
-                ' Only "[System] []" lines are parsed. Any such line clears fc, and only the loot
-                ' branches set it again, so a hit or miss line ends the loot wait.
-                If line12.Contains("[System] []") Then
-                    fc = False
+                ' Only "[System] []" lines are parsed. Any such line clears lootwait, and only the
+                ' loot branches set it again, so a hit or miss line ends the loot wait.
+                If logline.Contains("[System] []") Then
+                    lootwait = False
                     ' The amount is taken from the second-to-last space-separated word.
                     ' Convert.ToDecimal reads it with the current culture's decimal separator and
                     ' throws on anything else, which ends the thread.
-                    If line12.Contains("[System] [] You received ") Then
+                    If logline.Contains("[System] [] You received ") Then
                         ' universal ammo
-                        If line12.Contains("Universal Ammo") Then
-                            Dim shot As Short = line12.Split(" ").Length()
-                            text12 = line12.Split(" ")(shot - 2)
+                        If logline.Contains("Universal Ammo") Then
+                            Dim wordcount As Short = logline.Split(" ").Length()
+                            word = logline.Split(" ")(wordcount - 2)
                             ' The received count is divided by 101 before it is added, for example
                             ' 2020 gives 20. It is kept out of kill loot, the loots count and the
                             ' loot wait.
-                            runammomu += Convert.ToDecimal(text12) / 101
+                            runammomu += Convert.ToDecimal(word) / 101
                             'shrap fix
-                        ElseIf line12.Contains("Shrapnel") Then
+                        ElseIf logline.Contains("Shrapnel") Then
                             If killone = True Then
                                 Killonec.killing = False
                                 If Killonec.looting = False Then
@@ -168,17 +160,17 @@ Public Class From
                                     Killtwoc.kill_looted = DateTime.UtcNow
                                 End If
                             End If
-                            fc = True
-                            Dim shot As Short = line12.Split(" ").Length()
-                            text12 = line12.Split(" ")(shot - 2)
-                            Dim nas As Decimal = Convert.ToDecimal(text12)
-                            runshap += nas
+                            lootwait = True
+                            Dim wordcount As Short = logline.Split(" ").Length()
+                            word = logline.Split(" ")(wordcount - 2)
+                            Dim amount As Decimal = Convert.ToDecimal(word)
+                            runshap += amount
                             If killone = True Then
-                                Killonec.loot += nas
+                                Killonec.loot += amount
                                 Killonec.looting = True
                             End If
                             If killtwo = True Then
-                                Killtwoc.loot += nas
+                                Killtwoc.loot += amount
                                 Killtwoc.looting = True
                             End If
                             loot = 1
@@ -189,22 +181,22 @@ Public Class From
                             If killtwo = True Then
                                 Killtwoc.killing = False
                             End If
-                            fc = True
-                            Dim shot As Short = line12.Split(" ").Length()
-                            text12 = line12.Split(" ")(shot - 2)
-                            Dim nas As Decimal = Convert.ToDecimal(text12)
-                            runotherloot += nas
+                            lootwait = True
+                            Dim wordcount As Short = logline.Split(" ").Length()
+                            word = logline.Split(" ")(wordcount - 2)
+                            Dim amount As Decimal = Convert.ToDecimal(word)
+                            runotherloot += amount
                             If killone = True Then
-                                Killonec.loot += nas
+                                Killonec.loot += amount
                                 Killonec.looting = True
                             End If
                             If killtwo = True Then
-                                Killtwoc.loot += nas
+                                Killtwoc.loot += amount
                                 Killtwoc.looting = True
                             End If
                             loot = 1
                         End If
-                    ElseIf line12.Contains("The target") Then
+                    ElseIf logline.Contains("The target") Then
                         ' Only the first such line of a kill adds to hit_kill and the kill cost.
                         ' Later ones while killing is set add to the session totals only.
                         If killone = True Then
@@ -212,7 +204,7 @@ Public Class From
                                 Killonec.killstart = DateTime.UtcNow
                                 Killonec.killing = True
                                 Killonec.hit_kill += 1
-                                Killonec.killcostrun += realshotscostsone
+                                Killonec.killcostrun += realshotcost
                             End If
                         End If
                         If killtwo = True Then
@@ -220,14 +212,14 @@ Public Class From
                                 Killtwoc.killstart = DateTime.UtcNow
                                 Killtwoc.killing = True
                                 Killtwoc.hit_kill += 1
-                                Killtwoc.killcostrun += realshotscostsone
+                                Killtwoc.killcostrun += realshotcost
                             End If
                         End If
-                        runammo += realammoSetupone
-                        rundecay += realdecaysets
+                        runammo += realammo
+                        rundecay += realdecay
                         evaded += 1
                         shotscount += 1
-                    ElseIf line12.Contains("Critical hit - Additional damage! You inflicted") Then 'crit
+                    ElseIf logline.Contains("Critical hit - Additional damage! You inflicted") Then 'crit
                         If killone = True Then
                             If Killonec.killing = False Then
                                 Killonec.killstart = DateTime.UtcNow
@@ -238,31 +230,31 @@ Public Class From
                                 Killtwoc.killstart = DateTime.UtcNow
                             End If
                         End If
-                        runammo += realammoSetupone
-                        rundecay += realdecaysets
+                        runammo += realammo
+                        rundecay += realdecay
                         crit += 1
                         shotscount += 1
-                        Dim shot As Short = line12.Split(" ").Length()
+                        Dim wordcount As Short = logline.Split(" ").Length()
                         ' Damage is the fourth-from-last word of the line.
-                        text12 = line12.Split(" ")(shot - 4)
-                        totaldamage += Convert.ToDecimal(text12)
+                        word = logline.Split(" ")(wordcount - 4)
+                        totaldamage += Convert.ToDecimal(word)
                         ' Hits and crits always mark the kill as running and charge one shot to
                         ' it, unlike evade lines.
                         If killone = True Then
-                            Killonec.damage += Convert.ToDecimal(text12)
+                            Killonec.damage += Convert.ToDecimal(word)
                             Killonec.killing = True
                             Killonec.hit_kill += 1
-                            Killonec.killcostrun += realshotscostsone
+                            Killonec.killcostrun += realshotcost
                         End If
                         If killtwo = True Then
-                            Killtwoc.damage += Convert.ToDecimal(text12)
+                            Killtwoc.damage += Convert.ToDecimal(word)
                             Killtwoc.killing = True
                             Killtwoc.hit_kill += 1
-                            Killtwoc.killcostrun += realshotscostsone
+                            Killtwoc.killcostrun += realshotcost
                         End If
 
 
-                    ElseIf line12.Contains("You inflicted") Then
+                    ElseIf logline.Contains("You inflicted") Then
                         If killone = True Then
                             If Killonec.killing = False Then
                                 Killonec.killstart = DateTime.UtcNow
@@ -274,68 +266,68 @@ Public Class From
                             End If
                         End If
 
-                        runammo += realammoSetupone
-                        rundecay += realdecaysets
+                        runammo += realammo
+                        rundecay += realdecay
                         shotscount += 1
-                        Dim shot As Short = line12.Split(" ").Length()
-                        text12 = line12.Split(" ")(shot - 4)
-                        totaldamage += Convert.ToDecimal(text12)
+                        Dim wordcount As Short = logline.Split(" ").Length()
+                        word = logline.Split(" ")(wordcount - 4)
+                        totaldamage += Convert.ToDecimal(word)
                         If killone = True Then
-                            Killonec.damage += Convert.ToDecimal(text12)
+                            Killonec.damage += Convert.ToDecimal(word)
                             Killonec.killing = True
                             Killonec.hit_kill += 1
-                            Killonec.killcostrun += realshotscostsone
+                            Killonec.killcostrun += realshotcost
                         End If
                         If killtwo = True Then
-                            Killtwoc.damage += Convert.ToDecimal(text12)
+                            Killtwoc.damage += Convert.ToDecimal(word)
                             Killtwoc.killing = True
                             Killtwoc.hit_kill += 1
-                            Killtwoc.killcostrun += realshotscostsone
+                            Killtwoc.killcostrun += realshotcost
                         End If
-                    ElseIf line12.Contains("[System] [] You missed") Then
-                        runammo += realammoSetupone
-                        rundecay += realdecaysets
+                    ElseIf logline.Contains("[System] [] You missed") Then
+                        runammo += realammo
+                        rundecay += realdecay
                         miss += 1
                         shotscount += 1
                         If killone = True Then
                             Killonec.killing = True
                             Killonec.hit_kill += 1
-                            Killonec.killcostrun += realshotscostsone
+                            Killonec.killcostrun += realshotcost
                         End If
                         If killtwo = True Then
                             Killtwoc.killing = True
                             Killtwoc.hit_kill += 1
-                            Killtwoc.killcostrun += realshotscostsone
+                            Killtwoc.killcostrun += realshotcost
                         End If
 
                     Else
-                        If line12.Contains("You healed yourself") Then
-                            Dim shot As Short = line12.Split(" ").Length()
-                            text12 = line12.Split(" ")(shot - 2)
+                        If logline.Contains("You healed yourself") Then
+                            Dim wordcount As Short = logline.Split(" ").Length()
+                            word = logline.Split(" ")(wordcount - 2)
 
                             ' Only heals larger than lifestealmax are charged to the heal tool.
                             ' Heal costs always come from Setupone, whichever setup is active.
-                            If Convert.ToDecimal(text12) > Setupone.lifestealmax Then
+                            If Convert.ToDecimal(word) > Setupone.lifestealmax Then
                                 runhammo += Setupone.Hammo_burn
                                 runhdecay += Setupone.Hitem_decay
                             End If
                         End If
-                        If line12.Contains("Received Effect Over Time: Heal") Then
+                        If logline.Contains("Received Effect Over Time: Heal") Then
                             runhammo += Setupone.Hammo_burnt
                             runhdecay += Setupone.Hitem_decayt
                         End If
                         ' Every incoming attack raises mob_hits and exactly one of mob_miss,
                         ' mob_hit or you_evade, so the three ratios shown later add up to 1.
-                        If line12.Contains("The attack missed you") Then
+                        If logline.Contains("The attack missed you") Then
                             mob_hits += 1
                             mob_miss += 1
-                        ElseIf line12.Contains("Damage deflected") Or line12.Contains("You took") Then
+                        ElseIf logline.Contains("Damage deflected") Or logline.Contains("You took") Then
                             mob_hits += 1
                             mob_hit += 1
-                        ElseIf line12.Contains("You") And line12.Contains("the attack") Then
+                        ElseIf logline.Contains("You") And logline.Contains("the attack") Then
                             mob_hits += 1
                             you_evade += 1
-                        ElseIf line12.Contains("Your enhancer") Then
+                        ElseIf logline.Contains("Your enhancer") Then
                             ' An enhancer line marks the kill as running again and clears its
                             ' looting flag, which keeps it from being closed at this flush.
                             If killone = True Then
@@ -346,7 +338,7 @@ Public Class From
                                 Killtwoc.killing = True
                                 Killtwoc.looting = False
                             End If
-                            loot = False
+                            loot = 0
                         End If
                     End If
                 End If
@@ -358,11 +350,11 @@ end1:
             ' countloops is not reset when more loot arrives, so a burst is cut off after two
             ' delayed passes and the summary is written anyway.
             If countloops > 1 Then
-                fc = False
+                lootwait = False
                 countloops = 0
             End If
 
-            If fc = False Then
+            If lootwait = False Then
                 ' Only kills with at least one recorded shot get a summary.
                 If killone = True AndAlso Killonec.hit_kill <> 0 Then
 
@@ -378,10 +370,9 @@ end1:
                     ' A kill is closed on the first flush after its loot arrived. The row holds
                     ' hits, damage, loot/cost ratio, cost and loot. For example, loot 3.00 and
                     ' cost 2.50 give 1.2. A kill that cost nothing shows a ratio of 0.
-                    If Killonec.looting = True And fc = False Then
+                    If Killonec.looting = True And lootwait = False Then
                         Killonec.killing = False
                         Killonec.looting = False
-                        Dim timeout As String = String.Format(Killonec.hit_kill, "0:00")
                         RichTextBox1.Invoke(Sub()
                                                 ' PadLeft pads with zeros to a minimum width, for
                                                 ' example 7 hits become "07" and damage 42 becomes
@@ -415,7 +406,7 @@ end1:
                                           k2cost.Text = Math.Round(Killtwoc.killcostrun, 2).ToString
                                       End Sub)
                     End If
-                    If Killtwoc.looting = True And fc = False Then
+                    If Killtwoc.looting = True And lootwait = False Then
                         Killtwoc.killing = False
                         Killtwoc.looting = False
                         RichTextBox1.Invoke(Sub()
@@ -449,7 +440,7 @@ end1:
                 End If
                 ' loots counts loot events, not items. Several loot lines in one burst raise it by
                 ' one.
-                If loot >= 1 And fc = False Then
+                If loot >= 1 And lootwait = False Then
                     loots += 1
                     loot = 0
                 End If
