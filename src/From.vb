@@ -16,7 +16,7 @@ Public Class From
     ''' Only the first click creates and starts the threads. Later clicks only flip the shared pause
     ''' flag.
     ''' </summary>
-    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles start.Click
+    Private Sub start_Click(sender As Object, e As EventArgs) Handles start.Click
         If start.Text = "start" Then
             t = New Thread(AddressOf Filereader)
             boxs1t = New Thread(AddressOf Updatebox1)
@@ -41,7 +41,7 @@ Public Class From
             inread.Close()
 
             File_index = index
-            ' Both threads loop forever and stop only when aborted in From2.
+            ' Both threads loop forever and stop only when aborted in From_Closing.
             boxs1t.Start()
             t.Start()
         ElseIf start.Text = "pause" Then
@@ -455,7 +455,7 @@ end1:
             Thread.Sleep(100)
         End While
     End Sub
-    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles addgunl.Click
+    Private Sub addgunl_Click(sender As Object, e As EventArgs) Handles addgunl.Click
         addgun.Show()
     End Sub
 
@@ -543,9 +543,9 @@ end1:
     ''' neither option checked, the values are unchanged. With no item selected, select does nothing.
     ''' </summary>
     Private Sub Selgun1_Click(sender As Object, e As EventArgs) Handles selgun1.Click
-        Dim te001 As String = gunlist1.SelectedItem
-        If te001 Is Nothing Then Exit Sub
-        Dim Parts() As String = te001.Split(",")
+        Dim item As String = gunlist1.SelectedItem
+        If item Is Nothing Then Exit Sub
+        Dim Parts() As String = item.Split(",")
         Dim ammoCostValue As Decimal = Parts(1)
         Dim Gundecay As Decimal = Parts(2)
         ' Ench is read only when select is clicked, so a later change needs another click.
@@ -562,9 +562,9 @@ end1:
         Setupone.Weap_decay = Gundecay
     End Sub
     Private Sub Selgun2_Click(sender As Object, e As EventArgs) Handles selgun2.Click
-        Dim te001 As String = gunlist2.SelectedItem
-        If te001 Is Nothing Then Exit Sub
-        Dim Parts() As String = te001.Split(",")
+        Dim item As String = gunlist2.SelectedItem
+        If item Is Nothing Then Exit Sub
+        Dim Parts() As String = item.Split(",")
         Dim ammoCostValue As Decimal = Parts(1)
         Dim Gundecay As Decimal = Parts(2)
         Dim Enhancements2 As Decimal = setup2ench.Value
@@ -584,16 +584,16 @@ end1:
     ''' Attachment items are "name,decay".
     ''' </summary>
     Private Sub Selatt1_Click(sender As Object, e As EventArgs) Handles selatt1.Click
-        Dim te002 As String = attlist1.SelectedItem
-        If te002 Is Nothing Then Exit Sub
-        Dim Parts() As String = te002.Split(",")
+        Dim item As String = attlist1.SelectedItem
+        If item Is Nothing Then Exit Sub
+        Dim Parts() As String = item.Split(",")
         Dim Attdecay As Decimal = Parts(1)
         Setupone.Att_decay = Attdecay
     End Sub
     Private Sub Selatt2_Click(sender As Object, e As EventArgs) Handles selatt2.Click
-        Dim te002 As String = attlist2.SelectedItem
-        If te002 Is Nothing Then Exit Sub
-        Dim Parts() As String = te002.Split(",")
+        Dim item As String = attlist2.SelectedItem
+        If item Is Nothing Then Exit Sub
+        Dim Parts() As String = item.Split(",")
         Dim Attdecay As Decimal = Parts(1)
         Setuptwo.Att_decay = Attdecay
     End Sub
@@ -602,18 +602,18 @@ end1:
     ''' Amp items are "name,ammo,decay".
     ''' </summary>
     Private Sub Selamp1_Click(sender As Object, e As EventArgs) Handles selamp1.Click
-        Dim te003 As String = amplist1.SelectedItem
-        If te003 Is Nothing Then Exit Sub
-        Dim Parts() As String = te003.Split(",")
+        Dim item As String = amplist1.SelectedItem
+        If item Is Nothing Then Exit Sub
+        Dim Parts() As String = item.Split(",")
         Dim Ammoamp As Decimal = Parts(1)
         Dim Ampdecay As Decimal = Parts(2)
         Setupone.Ammo_amp = Ammoamp
         Setupone.Amp_decay = Ampdecay
     End Sub
     Private Sub Selamp2_Click(sender As Object, e As EventArgs) Handles selamp2.Click
-        Dim te003 As String = amplist2.SelectedItem
-        If te003 Is Nothing Then Exit Sub
-        Dim Parts() As String = te003.Split(",")
+        Dim item As String = amplist2.SelectedItem
+        If item Is Nothing Then Exit Sub
+        Dim Parts() As String = item.Split(",")
         Dim Ammoamp As Decimal = Parts(1)
         Dim Ampdecay As Decimal = Parts(2)
         Setuptwo.Ammo_amp = Ammoamp
@@ -623,7 +623,7 @@ end1:
     ''' loots is reset here, but lootsnum and missnum are refreshed only by the updater within 2
     ''' seconds.
     ''' </summary>
-    Private Sub Button4_Click(sender As Object, e As EventArgs) Handles clearmob.Click
+    Private Sub clearmob_Click(sender As Object, e As EventArgs) Handles clearmob.Click
         miss = 0
         crit = 0
         shotscount = 0
@@ -655,7 +655,7 @@ end1:
         decay.Text = "0"
     End Sub
 
-    Private Sub Button6_Click(sender As Object, e As EventArgs) Handles cleardef.Click
+    Private Sub cleardef_Click(sender As Object, e As EventArgs) Handles cleardef.Click
         mob_hits = 0
         mob_hit = 0
         mob_miss = 0
@@ -682,7 +682,7 @@ end1:
     ''' New threads are foreground by default, so the process would stay alive after the form closes
     ''' unless both are aborted.
     ''' </summary>
-    Private Sub From2(sender As Object, e As EventArgs) Handles Me.Closing
+    Private Sub From_Closing(sender As Object, e As EventArgs) Handles Me.Closing
         If boxs1t IsNot Nothing Then
             boxs1t.Abort()
         End If
@@ -833,22 +833,22 @@ end1:
     ''' Heal tool items are "name,ammo,decay,lifestealmax", and they are always stored in Setupone.
     ''' </summary>
     Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
-        Dim te006 As String = healtool.SelectedItem
-        If te006 Is Nothing Then Exit Sub
-        Dim Parts() As String = te006.Split(",")
-        Dim hammocost As Decimal = Parts(1)
+        Dim item As String = healtool.SelectedItem
+        If item Is Nothing Then Exit Sub
+        Dim Parts() As String = item.Split(",")
+        Dim hammo As Decimal = Parts(1)
         Dim hdecay As Decimal = Parts(2)
         Dim lifestealamount As Decimal = Parts(3)
-        Setupone.Hammo_burn = hammocost
+        Setupone.Hammo_burn = hammo
         Setupone.Hitem_decay = hdecay
         Setupone.lifestealmax = lifestealamount
     End Sub
 
-    Private Sub Button1_Click_1(sender As Object, e As EventArgs) Handles Button1.Click
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         Addheal.Show()
     End Sub
 
-    Private Sub Button2_Click_1(sender As Object, e As EventArgs) Handles ddthealbutton.Click
+    Private Sub ddthealbutton_Click(sender As Object, e As EventArgs) Handles ddthealbutton.Click
         addtheal.Show()
     End Sub
 
@@ -868,13 +868,13 @@ end1:
     ''' <summary>
     ''' Over-time heal items are "name,ammo,decay", stored in Setupone.
     ''' </summary>
-    Private Sub Button4_Click_1(sender As Object, e As EventArgs) Handles Button4.Click
-        Dim te006 As String = healttool.SelectedItem
-        If te006 Is Nothing Then Exit Sub
-        Dim Parts() As String = te006.Split(",")
-        Dim hammocost As Decimal = Parts(1)
+    Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click
+        Dim item As String = healttool.SelectedItem
+        If item Is Nothing Then Exit Sub
+        Dim Parts() As String = item.Split(",")
+        Dim hammo As Decimal = Parts(1)
         Dim hdecay As Decimal = Parts(2)
-        Setupone.Hammo_burnt = hammocost
+        Setupone.Hammo_burnt = hammo
         Setupone.Hitem_decayt = hdecay
     End Sub
 
