@@ -18,8 +18,8 @@ Public Class From
     ''' </summary>
     Private Sub start_Click(sender As Object, e As EventArgs) Handles start.Click
         If start.Text = "start" Then
-            t = New Thread(AddressOf Filereader)
-            boxs1t = New Thread(AddressOf Updatebox1)
+            readerthread = New Thread(AddressOf Filereader)
+            updaterthread = New Thread(AddressOf Updatebox1)
             start.Text = "pause"
             Dim user As String
             If TypeOf (My.User.CurrentPrincipal) Is WindowsPrincipal Then
@@ -42,8 +42,8 @@ Public Class From
 
             File_index = index
             ' Both threads loop forever and stop only when aborted in From_Closing.
-            boxs1t.Start()
-            t.Start()
+            updaterthread.Start()
+            readerthread.Start()
         ElseIf start.Text = "pause" Then
             ' Pausing keeps File_index, so lines written during the pause are parsed after resume.
             pause = True
@@ -683,11 +683,11 @@ end1:
     ''' unless both are aborted.
     ''' </summary>
     Private Sub From_Closing(sender As Object, e As EventArgs) Handles Me.Closing
-        If boxs1t IsNot Nothing Then
-            boxs1t.Abort()
+        If updaterthread IsNot Nothing Then
+            updaterthread.Abort()
         End If
-        If t IsNot Nothing Then
-            t.Abort()
+        If readerthread IsNot Nothing Then
+            readerthread.Abort()
         End If
         Thread.Sleep(1000)
     End Sub

@@ -27,8 +27,8 @@ Public Class Runing
     Public Shared you_evade As UInteger = 0
     Public Shared time As String
     Public Shared pause As Boolean = False
-    Public Shared boxs1t As Threading.Thread
-    Public Shared t As Threading.Thread
+    Public Shared updaterthread As Threading.Thread
+    Public Shared readerthread As Threading.Thread
     Public Shared update As Boolean = True
     Public Shared killone As Boolean
     Public Shared killtwo As Boolean

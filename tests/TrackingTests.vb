@@ -151,7 +151,7 @@ Public Class TrackingTests
         Open()
         StartTracking()
         Main.Close()
-        Assert.True(Runing.t.Join(5000))
-        Assert.True(Runing.boxs1t.Join(5000))
+        Assert.True(Runing.readerthread.Join(5000))
+        Assert.True(Runing.updaterthread.Join(5000))
     End Sub
 End Class
