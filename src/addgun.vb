@@ -1,7 +1,3 @@
-Imports System.Runtime.ExceptionServices
-Imports System.Windows.Forms.VisualStyles.VisualStyleElement
-Imports System.Windows.Forms.VisualStyles.VisualStyleElement.Menu
-
 Public Class addgun
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
         Me.Close()
