@@ -1,5 +1,3 @@
-Imports System.IO
-
 Public Class Addheal
 
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
@@ -19,9 +17,9 @@ Public Class Addheal
         ' A line break goes before the entry only if the file already has lines, so an empty file
         ' gets no blank first line. The file must already exist.
         If System.IO.File.ReadAllLines(filepath).Length > 0 Then
-            File.AppendAllText(filepath, vbCrLf + entry)
+            System.IO.File.AppendAllText(filepath, vbCrLf + entry)
         Else
-            File.AppendAllText(filepath, entry)
+            System.IO.File.AppendAllText(filepath, entry)
         End If
         Close()
     End Sub

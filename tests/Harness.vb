@@ -1,6 +1,3 @@
-Imports System.Security.Principal
-Imports System.Threading
-
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 ''' <summary>
